@@ -30,10 +30,21 @@ Public Class frmBushouchazi
                 link.Text = radical
                 link.AutoSize = True
                 link.Location = New Point(x, y)
+                link.Tag = heading.Text
+                AddHandler link.LinkClicked, AddressOf Radical_LinkClicked
                 x += cell
             Next
             y += cell + 4
         Next
+    End Sub
+
+    '選んだ部首とその画数を SharedState に入れ、窓の上に出す。
+    Private Sub Radical_LinkClicked(ByVal sender As Object, ByVal e As LinkLabelLinkClickedEventArgs)
+        SharedState.LabelText = sender.Tag
+        SharedState.ValueText = sender.Text
+        SharedState.StatusCode = 1
+        Label1.Text = SharedState.LabelText
+        Label2.Text = SharedState.ValueText
     End Sub
 
 End Class

@@ -22,4 +22,25 @@ Public Class FrmBushouchaziTests
         End Using
     End Sub
 
+    '部首を続けて二度選ぶと、二度目の選択が一度目を置き換える。
+    <Fact>
+    Public Sub PickingRadicalsFillsSharedStateAndTopLabels()
+        Using form As New frmBushouchazi()
+            form.Show()
+            Assert.Equal("", form.Label1.Text)
+            Assert.Equal("", form.Label2.Text)
+            Click(form.LinkLabel30)
+            Assert.Equal(New String() {"3画", "口", "3画", "口"}, {SharedState.LabelText, SharedState.ValueText, form.Label1.Text, form.Label2.Text})
+            Assert.Equal(1S, SharedState.StatusCode)
+            Click(form.LinkLabel1)
+            Assert.Equal(New String() {"1画", "一", "1画", "一"}, {SharedState.LabelText, SharedState.ValueText, form.Label1.Text, form.Label2.Text})
+            Assert.True(form.Visible)
+        End Using
+    End Sub
+
+    Private Shared Sub Click(ByVal link As LinkLabel)
+        Dim onLinkClicked = GetType(LinkLabel).GetMethod("OnLinkClicked", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic)
+        onLinkClicked.Invoke(link, {New LinkLabelLinkClickedEventArgs(link.Links(0))})
+    End Sub
+
 End Class
