@@ -1,10 +1,3 @@
-#Region "Imports"
-
-Imports System.Drawing
-Imports System.Security.Permissions
-
-#End Region
-
 Module SharedState
 
     Public StatusCode As Short
